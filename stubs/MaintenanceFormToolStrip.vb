@@ -9,12 +9,12 @@ Namespace MicroFour.StrataFrame.UI.Windows.Forms
 
         Public Sub New()
             MyBase.New(New ToolStripItem() {})
-            Me.AddButton("tsbBrowse", "Browse", AddressOf Me.Browse)
+            Me.AddButton("tsbBrowse", "Browse", Sub() Me.BrowseDialog.ShowDialog())
             Me.Items.Add(New ToolStripSeparator())
-            Me.AddButton("tsbFirst", "First", AddressOf Me.MoveFirst)
-            Me.AddButton("tsbPrevious", "Previous", AddressOf Me.MovePrevious)
-            Me.AddButton("tsbNext", "Next", AddressOf Me.MoveNext)
-            Me.AddButton("tsbLast", "Last", AddressOf Me.MoveLast)
+            Me.AddButton("tsbFirst", "First", Sub() Me.BusinessObject.MoveFirst())
+            Me.AddButton("tsbPrevious", "Previous", Sub() Me.BusinessObject.MovePrevious())
+            Me.AddButton("tsbNext", "Next", Sub() Me.BusinessObject.MoveNext())
+            Me.AddButton("tsbLast", "Last", Sub() Me.BusinessObject.MoveLast())
         End Sub
 
         Public Property BrowseDialog As BrowseDialog
@@ -33,26 +33,6 @@ Namespace MicroFour.StrataFrame.UI.Windows.Forms
                 Return CType(Me.ParentContainer, StandardForm).PrimaryBusinessObject
             End Get
         End Property
-
-        Private Sub Browse(ByVal sender As Object, ByVal e As EventArgs)
-            Me.BrowseDialog.ShowDialog()
-        End Sub
-
-        Private Sub MoveFirst(ByVal sender As Object, ByVal e As EventArgs)
-            Me.BusinessObject.MoveFirst()
-        End Sub
-
-        Private Sub MovePrevious(ByVal sender As Object, ByVal e As EventArgs)
-            Me.BusinessObject.MovePrevious()
-        End Sub
-
-        Private Sub MoveNext(ByVal sender As Object, ByVal e As EventArgs)
-            Me.BusinessObject.MoveNext()
-        End Sub
-
-        Private Sub MoveLast(ByVal sender As Object, ByVal e As EventArgs)
-            Me.BusinessObject.MoveLast()
-        End Sub
 
     End Class
 

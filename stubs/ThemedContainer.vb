@@ -10,7 +10,6 @@ Namespace MicroFour.StrataFrame.UI.Windows.Forms
         Implements ISupportInitialize
 
         Private Const TitleBarHeight As Integer = 25
-        Private _title As String = String.Empty
 
         Public Sub New()
             Me.DoubleBuffered = True
@@ -18,16 +17,7 @@ Namespace MicroFour.StrataFrame.UI.Windows.Forms
             Me.Padding = New System.Windows.Forms.Padding(2, TitleBarHeight + 2, 2, 2)
         End Sub
 
-        Public Property Title() As String
-            Get
-                Return Me._title
-            End Get
-            Set(ByVal value As String)
-                Me._title = value
-                Me.Invalidate()
-            End Set
-        End Property
-
+        Public Property Title As String
         Public Property TitlePrimaryColor As Color = Color.White
         Public Property TitleSecondaryColor As Color = Color.SteelBlue
         Public Property CloseButtonStyle As CloseButtonType
@@ -43,14 +33,9 @@ Namespace MicroFour.StrataFrame.UI.Windows.Forms
         End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
-            Dim bar As New Rectangle(0, 0, Me.Width, TitleBarHeight)
-            If bar.Width > 0 Then
-                Using brush As New LinearGradientBrush(bar, Me.TitlePrimaryColor, Me.TitleSecondaryColor, LinearGradientMode.Horizontal)
-                    e.Graphics.FillRectangle(brush, bar)
-                End Using
-            End If
+            Gradient.Fill(e.Graphics, New Rectangle(0, 0, Me.Width, TitleBarHeight), Me.TitlePrimaryColor, Me.TitleSecondaryColor, LinearGradientMode.Horizontal)
             Using titleFont As New Font(Me.Font, FontStyle.Bold), titleBrush As New SolidBrush(Me.ForeColor)
-                e.Graphics.DrawString(Me._title, titleFont, titleBrush, 6, 6)
+                e.Graphics.DrawString(Me.Title, titleFont, titleBrush, 6, 6)
             End Using
             MyBase.OnPaint(e)
         End Sub

@@ -71,11 +71,7 @@ Namespace MicroFour.StrataFrame.UI.Windows.Forms
         End Sub
 
         Protected Overrides Sub OnPaintBackground(ByVal e As System.Windows.Forms.PaintEventArgs)
-            If Me.Width > 0 AndAlso Me.Height > 0 Then
-                Using brush As New LinearGradientBrush(Me.ClientRectangle, Me.GradientBegin, Me.GradientEnd, LinearGradientMode.Vertical)
-                    e.Graphics.FillRectangle(brush, Me.ClientRectangle)
-                End Using
-            End If
+            Gradient.Fill(e.Graphics, Me.ClientRectangle, Me.GradientBegin, Me.GradientEnd, LinearGradientMode.Vertical)
         End Sub
 
     End Class
