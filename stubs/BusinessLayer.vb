@@ -49,7 +49,8 @@ Namespace MicroFour.StrataFrame.BusinessFramework
         Public Sub FillAll()
             Dim ds As New DataSet()
             ds.ReadXml(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Me.TableName & ".xml"))
-            Me.CopyDataFrom(ds.Tables(Me.TableName), 0)
+            Me._table = ds.Tables(Me.TableName)
+            Me.MoveAbsolute(0)
         End Sub
 
         Public Sub CopyDataFrom(ByVal table As DataTable, ByVal rowIndex As Integer)
