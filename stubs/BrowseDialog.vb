@@ -152,8 +152,9 @@ Namespace MicroFour.StrataFrame.UI.Windows.Forms
             Dim buttonTop As Integer = Me._results.Bottom + 10
             Dim btnOK As Button = Me.AddButton("btnOK", "OK", New Point(259, buttonTop))
             AddHandler btnOK.Click, AddressOf Me.AcceptSelection
-            Me.CancelButton = Me.AddButton("btnCancel", "Cancel", New Point(340, buttonTop))
-            CType(Me.CancelButton, Button).DialogResult = DialogResult.Cancel
+            Dim btnCancel As Button = Me.AddButton("btnCancel", "Cancel", New Point(340, buttonTop))
+            btnCancel.DialogResult = DialogResult.Cancel
+            Me.CancelButton = btnCancel
             Me.ClientSize = New Size(427, buttonTop + 35)
         End Sub
 
@@ -189,15 +190,7 @@ Namespace MicroFour.StrataFrame.UI.Windows.Forms
                 For Each fieldName As String In layout.DisplayFieldNames
                     values.Add(row(fieldName))
                 Next
-                Dim listItem As ListViewItem = Nothing
-                For Each column As BrowseColumnItem In layout.BrowseColumns
-                    Dim cell As String = String.Format(column.FormatString, values.ToArray())
-                    If listItem Is Nothing Then
-                        listItem = Me._results.Items.Add(cell)
-                    Else
-                        listItem.SubItems.Add(cell)
-                    End If
-                Next
+                Me._results.Items.Add(New ListViewItem(layout.BrowseColumns.Select(Function(column) String.Format(column.FormatString, values.ToArray())).ToArray()))
             Next
             Me._results.EndUpdate()
         End Sub
